@@ -21,6 +21,7 @@ Public Class Main
     End Sub
     Private Sub mnuHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelp.Click
         Dim HelpProgram As New help
+        HelpProgram.Show()
     End Sub
 #End Region
 
@@ -300,7 +301,7 @@ Public Class Main
     End Sub
     Private Sub btnBitmapCompile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBitmapCompile.Click
         '\hpc\trunk\data\levels\halo boss battle\dispsplosion-01.jms
-        Select Case txtLevel.Text
+        Select Case txtBitmap.Text
             Case ".tif"
             Case Else
 
@@ -378,7 +379,7 @@ Public Class Main
     End Sub
 
     Private Sub btnPackage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPackage.Click
-        Select Case txtLevel.Text
+        Select Case txtLevelCompile.Text
             Case ".scenario"
             Case Else
                 'tags\levels\your level.map
@@ -455,7 +456,7 @@ Public Class Main
 
     End Sub
     Private Sub btnModel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnModel.Click
-        Select Case txtLevel.Text
+        Select Case txtModel.Text
             Case ".jms"
             Case Else
                 Dim tagDir As String = txtModel.Text
