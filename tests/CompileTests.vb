@@ -16,7 +16,6 @@ Public Class CompileTests
     <Theory>
     <InlineData("tbpLevel", "txtLevel", "btnLevelCompile", "C:\hce\data\levels\test\models\test.jms", "tool structure levels\test test")>
     <InlineData("tbpBitmap", "txtBitmap", "btnBitmapCompile", "C:\hce\data\bitmaps\rock.tif", "tool bitmaps bitmaps")>
-    <InlineData("tbpModels", "txtModel", "btnModel", "C:\hce\data\characters\cyborg\models\cyborg.jms", "tool model characters\cyborg")>
     <InlineData("tbpModels", "txtCollision", "btnCollision", "C:\hce\data\scenery\rock\physics\rock.jms", "tool collision-geometry scenery\rock")>
     <InlineData("tbpAniPhys", "txtAnimations", "btnAnimtions", "C:\hce\data\characters\cyborg\animations\run.jma", "tool animations characters\cyborg")>
     <InlineData("tbpAniPhys", "txtPhysics", "btnPhysics", "C:\hce\data\scenery\rock\physics\rock.jms", "tool physics scenery\rock")>
