@@ -115,8 +115,8 @@ Public Class Main
                 level = ""
                 quality = ""
                 ' The / operator yields a Double, so track values 0 to 10 become 0 to 1 in steps
-                ' of 0.1. The string form uses the current culture's decimal separator.
-                threshold = trbRad.Value / 10
+                ' of 0.1. The string form always uses a point as the decimal separator.
+                threshold = (trbRad.Value / 10).ToString(Globalization.CultureInfo.InvariantCulture)
 
                 compile = ""
                 Try
@@ -138,34 +138,37 @@ Public Class Main
                         quality = "1"
                     Else
                         MsgBox("Please Select a Quality")
+                        Exit Try
                     End If
 
                     ' Arguments go in the order scenario path, bsp name, quality, threshold. In
-                    ' the example, Quality 0 and a track value of 5 give levels\test\test test 0
-                    ' 0.5.
-                    compile = path & "\" & level & " " & level & " " & quality & " " & threshold
+                    ' the example, Quality 0 and a track value of 5 give "levels\test\test" "test"
+                    ' 0 0.5.
+                    compile = """" & path & "\" & level & """ """ & level & """ " & quality & " " & threshold
 
                 Catch ex As Exception
                     MsgBox("Please Select a file then choose the qualty and the threshold desired.")
                 Finally
 
-                    ' The Finally block runs after the Catch too, so the batch is written and
-                    ' started with whatever arguments were built before the failure. The array has
-                    ' four slots, and slot 0 is left empty, so the batch begins with a blank line.
-                    Dim RadiosityBat(3) As String
-                    ' Changing to the application folder lets cmd find the tool there, whatever
-                    ' directory the process was started in.
-                    RadiosityBat(1) = "cd " & Application.StartupPath
-                    RadiosityBat(2) = "tool lightmaps " & compile
-                    ' The batch deletes itself as its last step.
-                    RadiosityBat(3) = "del compile.bat"
-                    ' Every compile handler writes the same compile.bat, overwriting the previous
-                    ' one.
-                    System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", RadiosityBat)
+                    If compile <> "" Then
+                        ' The Finally block runs after the Catch too, so the batch is written and
+                        ' started only once all the arguments were built. The array has four slots,
+                        ' and slot 0 is left empty, so the batch begins with a blank line.
+                        Dim RadiosityBat(3) As String
+                        ' Changing to the application folder, and its drive, lets cmd find the tool
+                        ' there, whatever directory the process was started in.
+                        RadiosityBat(1) = "cd /d " & Application.StartupPath
+                        RadiosityBat(2) = "tool lightmaps " & compile
+                        ' The batch deletes itself as its last step.
+                        RadiosityBat(3) = "del compile.bat"
+                        ' Every compile handler writes the same compile.bat, overwriting the
+                        ' previous one.
+                        System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", RadiosityBat)
 
-                    ' The shell runs the batch in its own console window, and this call returns
-                    ' without waiting for the tool to finish.
-                    Process.Start(Application.StartupPath & "\compile.bat")
+                        ' The shell runs the batch in its own console window, and this call returns
+                        ' without waiting for the tool to finish.
+                        Process.Start(Application.StartupPath & "\compile.bat")
+                    End If
                 End Try
 
         End Select
@@ -174,7 +177,8 @@ Public Class Main
     Private Sub trbRad_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trbRad.Scroll
         Dim radVal As String
         ' This must use the same division as the threshold, so the displayed value equals what is
-        ' passed to the tool. A track value of 7 shows "Threshold is 0.7".
+        ' passed to the tool, written in the user's number format. A track value of 7 shows
+        ' "Threshold is 0.7".
         radVal = "Threshold is " & (trbRad.Value / 10)
         txtThreshold.Text = radVal
 
@@ -238,18 +242,20 @@ Public Class Main
                     ' For C:\hce\data\levels\test\models\test.jms, "levels" is at 12, "evels" at
                     ' 13 and the last "\" at 30, so Mid(tagDir, 13, 11) gives levels\test.
                     path = Mid(tagDir, tagDir.LastIndexOf("levels") + 1, tagDir.LastIndexOf("\") - tagDir.LastIndexOf("evels") - 6)
-                    compile = path & " " & level
+                    compile = """" & path & """ """ & level & """"
                 Catch ex As Exception
                     MsgBox("Please select a .jms file")
                 Finally
 
-                    Dim LevelCompileBat(3) As String
-                    LevelCompileBat(1) = "cd " & Application.StartupPath
-                    LevelCompileBat(2) = "tool structure " & compile
-                    LevelCompileBat(3) = "del compile.bat"
-                    System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", LevelCompileBat)
+                    If compile <> "" Then
+                        Dim LevelCompileBat(3) As String
+                        LevelCompileBat(1) = "cd /d " & Application.StartupPath
+                        LevelCompileBat(2) = "tool structure " & compile
+                        LevelCompileBat(3) = "del compile.bat"
+                        System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", LevelCompileBat)
 
-                    Process.Start(Application.StartupPath & "\compile.bat")
+                        Process.Start(Application.StartupPath & "\compile.bat")
+                    End If
                 End Try
 
         End Select
@@ -320,15 +326,18 @@ Public Class Main
 
                 Catch ex As Exception
                     MsgBox("Please select a .tif file")
+                    compile = ""
                 Finally
 
-                    Dim BitmapsBat(3) As String
-                    BitmapsBat(1) = "cd " & Application.StartupPath
-                    BitmapsBat(2) = "tool bitmaps " & compile
-                    BitmapsBat(3) = "del compile.bat"
-                    System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", BitmapsBat)
+                    If compile <> "" Then
+                        Dim BitmapsBat(3) As String
+                        BitmapsBat(1) = "cd /d " & Application.StartupPath
+                        BitmapsBat(2) = "tool bitmaps """ & compile & """"
+                        BitmapsBat(3) = "del compile.bat"
+                        System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", BitmapsBat)
 
-                    Process.Start(Application.StartupPath & "\compile.bat")
+                        Process.Start(Application.StartupPath & "\compile.bat")
+                    End If
 
                 End Try
 
@@ -397,13 +406,15 @@ Public Class Main
                     MsgBox("Please select a .scenario file")
                 Finally
 
-                    Dim LevelPackageBat(3) As String
-                    LevelPackageBat(1) = "cd " & Application.StartupPath
-                    LevelPackageBat(2) = "tool build-cache-file " & path
-                    LevelPackageBat(3) = "del compile.bat"
-                    System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", LevelPackageBat)
+                    If path <> "" Then
+                        Dim LevelPackageBat(3) As String
+                        LevelPackageBat(1) = "cd /d " & Application.StartupPath
+                        LevelPackageBat(2) = "tool build-cache-file """ & path & """"
+                        LevelPackageBat(3) = "del compile.bat"
+                        System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", LevelPackageBat)
 
-                    Process.Start(Application.StartupPath & "\compile.bat")
+                        Process.Start(Application.StartupPath & "\compile.bat")
+                    End If
 
                 End Try
 
@@ -475,15 +486,17 @@ Public Class Main
                     MsgBox("Please select a .jms file")
                 Finally
 
-                    'Writes compile.bat
+                    If model <> "" Then
+                        'Writes compile.bat
 
-                    Dim ModelCompileBat(3) As String
-                    ModelCompileBat(1) = "cd " & Application.StartupPath
-                    ModelCompileBat(2) = "tool model " & model
-                    ModelCompileBat(3) = "del compile.bat"
-                    System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", ModelCompileBat)
+                        Dim ModelCompileBat(3) As String
+                        ModelCompileBat(1) = "cd /d " & Application.StartupPath
+                        ModelCompileBat(2) = "tool model """ & model & """"
+                        ModelCompileBat(3) = "del compile.bat"
+                        System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", ModelCompileBat)
 
-                    Process.Start(Application.StartupPath & "\compile.bat")
+                        Process.Start(Application.StartupPath & "\compile.bat")
+                    End If
                 End Try
 
         End Select
@@ -548,13 +561,15 @@ Public Class Main
                 Finally
 
 
-                    Dim CollisionCompileBat(3) As String
-                    CollisionCompileBat(1) = "cd " & Application.StartupPath
-                    CollisionCompileBat(2) = "tool collision-geometry " & collision
-                    CollisionCompileBat(3) = "del compile.bat"
-                    System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", CollisionCompileBat)
+                    If collision <> "" Then
+                        Dim CollisionCompileBat(3) As String
+                        CollisionCompileBat(1) = "cd /d " & Application.StartupPath
+                        CollisionCompileBat(2) = "tool collision-geometry """ & collision & """"
+                        CollisionCompileBat(3) = "del compile.bat"
+                        System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", CollisionCompileBat)
 
-                    Process.Start(Application.StartupPath & "\compile.bat")
+                        Process.Start(Application.StartupPath & "\compile.bat")
+                    End If
                 End Try
 
         End Select
@@ -569,9 +584,9 @@ Public Class Main
         ofdOpen.DefaultExt = "hsc"
         ofdOpen.Filter = "HSC|*.hsc"
         ofdOpen.FilterIndex = 1
-        ofdOpen.ShowDialog()
+        If ofdOpen.ShowDialog() <> DialogResult.OK Then Exit Sub
 
-        'Try-Catch to handle "cancel" option of the dialog
+        'Try-Catch to handle a file that cannot be read
         Try
             'Sets the file to open as the one chosen by the user
             If ofdOpen.FileName = "" Then
@@ -599,11 +614,12 @@ Public Class Main
                     rtbScript.SelectionLength = 0
             End Select
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
 
-        ' These run even when the load threw, since the Catch is empty.
+        ' These run only when the load succeeded.
         currentFile = ofdOpen.FileName
         ' Clearing Modified right after loading stops New from asking about unsaved changes that
         ' came only from the load.
@@ -641,7 +657,7 @@ Public Class Main
         SaveFileDialog1.DefaultExt = "hsc"
         SaveFileDialog1.Filter = "HSC|*.hsc"
         SaveFileDialog1.FilterIndex = 1
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         'Exits if no file is chosen
         If SaveFileDialog1.FileName = "" Then
@@ -674,6 +690,7 @@ Public Class Main
                 rtbScript.SelectionLength = 0
 
         End Select
+        rtbScript.Modified = False
 
     End Sub
 #End Region
@@ -741,13 +758,15 @@ Public Class Main
                     MsgBox("Please select a .jma|.jmm|.jmt|.jmr|.jmo file")
                 Finally
 
-                    Dim AnimationsBat(3) As String
-                    AnimationsBat(1) = "cd " & Application.StartupPath
-                    AnimationsBat(2) = "tool animations " & Animations
-                    AnimationsBat(3) = "del compile.bat"
-                    System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", AnimationsBat)
+                    If Animations <> "" Then
+                        Dim AnimationsBat(3) As String
+                        AnimationsBat(1) = "cd /d " & Application.StartupPath
+                        AnimationsBat(2) = "tool animations """ & Animations & """"
+                        AnimationsBat(3) = "del compile.bat"
+                        System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", AnimationsBat)
 
-                    Process.Start(Application.StartupPath & "\compile.bat")
+                        Process.Start(Application.StartupPath & "\compile.bat")
+                    End If
                 End Try
 
         End Select
@@ -813,12 +832,14 @@ Public Class Main
                     MsgBox("Please select a .jms file")
                 Finally
 
-                    Dim PhysicsBat(3) As String
-                    PhysicsBat(1) = "cd " & Application.StartupPath
-                    PhysicsBat(2) = "tool physics " & physics
-                    System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", PhysicsBat)
+                    If physics <> "" Then
+                        Dim PhysicsBat(3) As String
+                        PhysicsBat(1) = "cd /d " & Application.StartupPath
+                        PhysicsBat(2) = "tool physics """ & physics & """"
+                        System.IO.File.WriteAllLines(Application.StartupPath & "\compile.bat", PhysicsBat)
 
-                    Process.Start(Application.StartupPath & "\compile.bat")
+                        Process.Start(Application.StartupPath & "\compile.bat")
+                    End If
                 End Try
 
         End Select

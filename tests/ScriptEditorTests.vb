@@ -4,23 +4,38 @@ Public Class ScriptEditorTests
     <Fact>
     Sub OpenLoadsTheScriptAndShowsItsPath()
         File.WriteAllText(script, "(script startup begin)")
-        Using form As Main = ShownMain(), closer As New DialogCloser(DialogResult.Cancel)
+        Using form As Main = ShownMain()
             form.tbcEditor.SelectTab("tbpScript")
             form.ofdOpen.FileName = script
-            form.mnuOpen.PerformClick()
+            Using closer As New DialogCloser(DialogResult.OK)
+                form.mnuOpen.PerformClick()
+            End Using
             Assert.Equal("(script startup begin)", form.rtbScript.Text)
             Assert.Equal(script, form.txtScript.Text)
+            ' A cancelled Open keeps the edits.
+            form.rtbScript.Text = "(script startup end)"
+            Using closer As New DialogCloser(DialogResult.Cancel)
+                form.mnuOpen.PerformClick()
+            End Using
+            Assert.Equal("(script startup end)", form.rtbScript.Text)
         End Using
         File.Delete(script)
     End Sub
 
     <Fact>
     Sub SaveWritesTheTextToTheChosenFile()
-        Using form As Main = ShownMain(), closer As New DialogCloser(DialogResult.Cancel)
+        Using form As Main = ShownMain()
             form.tbcEditor.SelectTab("tbpScript")
             form.rtbScript.Text = "(script startup end)"
             form.SaveFileDialog1.FileName = script
-            form.mnuSave.PerformClick()
+            Using closer As New DialogCloser(DialogResult.OK)
+                form.mnuSave.PerformClick()
+            End Using
+            ' A cancelled Save leaves the file as it was.
+            form.rtbScript.Text = "(script startup begin)"
+            Using closer As New DialogCloser(DialogResult.Cancel)
+                form.mnuSave.PerformClick()
+            End Using
         End Using
         Assert.Equal("(script startup end)", File.ReadAllText(script))
         File.Delete(script)

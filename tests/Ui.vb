@@ -22,7 +22,7 @@ Friend Module Ui
         End Try
         Dim lines() As String = File.ReadAllLines(bat)
         File.Delete(bat)
-        Assert.Equal("cd " & Application.StartupPath, lines(1))
+        Assert.Equal("cd /d " & Application.StartupPath, lines(1))
         Return lines(2)
     End Function
 End Module
@@ -47,7 +47,12 @@ Friend Class DialogCloser
                 ' Mono's message box draws its text itself and keeps it in this field.
                 Dim text = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Message = If(text Is Nothing, dialog.Text, CStr(text.GetValue(dialog)))
-                dialog.DialogResult = answer
+                ' A file dialog takes OK only from its own button, which also reads the chosen name.
+                If answer = DialogResult.OK AndAlso dialog.AcceptButton IsNot Nothing Then
+                    dialog.AcceptButton.PerformClick()
+                Else
+                    dialog.DialogResult = answer
+                End If
                 Return
             End If
         Next
