@@ -84,9 +84,9 @@ Public Class Main
                             ' Opening and closing the reader only checks that the file can be
                             ' read. Any failure is swallowed, and the name is still copied into
                             ' the text box below.
-                            Dim objtwStreamReader As New System.IO.StreamReader(ofdScenario.FileName)
-                            objtwStreamReader.Close()
-                            objtwStreamReader = Nothing
+                            Dim objStreamReader As New System.IO.StreamReader(ofdScenario.FileName)
+                            objStreamReader.Close()
+                            objStreamReader = Nothing
                     End Select
                 Catch ex As Exception
 
@@ -212,9 +212,9 @@ Public Class Main
                     Select Case strFileExtension
                         Case ".jms"
                         Case Else
-                            Dim objtwStreamReader As New System.IO.StreamReader(ofdCompile.FileName)
-                            objtwStreamReader.Close()
-                            objtwStreamReader = Nothing
+                            Dim objStreamReader As New System.IO.StreamReader(ofdCompile.FileName)
+                            objStreamReader.Close()
+                            objStreamReader = Nothing
                     End Select
                 Catch ex As Exception
 
@@ -291,9 +291,9 @@ Public Class Main
                     Select Case strFileExtension
                         Case ".tiff"
                         Case Else
-                            Dim objtwStreamReader As New System.IO.StreamReader(ofdBitmaps.FileName)
-                            objtwStreamReader.Close()
-                            objtwStreamReader = Nothing
+                            Dim objStreamReader As New System.IO.StreamReader(ofdBitmaps.FileName)
+                            objStreamReader.Close()
+                            objStreamReader = Nothing
                     End Select
                 Catch ex As Exception
 
@@ -373,9 +373,9 @@ Public Class Main
                     Select Case strFileExtension
                         Case ".Scenario"
                         Case Else
-                            Dim objtwStreamReader As New System.IO.StreamReader(ofdPackaging.FileName)
-                            objtwStreamReader.Close()
-                            objtwStreamReader = Nothing
+                            Dim objStreamReader As New System.IO.StreamReader(ofdPackaging.FileName)
+                            objStreamReader.Close()
+                            objStreamReader = Nothing
                     End Select
                 Catch ex As Exception
 
@@ -452,9 +452,9 @@ Public Class Main
                     Select Case strFileExtension
                         Case ".jms"
                         Case Else
-                            Dim objtwStreamReader As New System.IO.StreamReader(ofdModel.FileName)
-                            objtwStreamReader.Close()
-                            objtwStreamReader = Nothing
+                            Dim objStreamReader As New System.IO.StreamReader(ofdModel.FileName)
+                            objStreamReader.Close()
+                            objStreamReader = Nothing
                     End Select
                 Catch ex As Exception
 
@@ -527,9 +527,9 @@ Public Class Main
                     Select Case strFileExtension
                         Case ".jms"
                         Case Else
-                            Dim objtwStreamReader As New System.IO.StreamReader(ofdCollision.FileName)
-                            objtwStreamReader.Close()
-                            objtwStreamReader = Nothing
+                            Dim objStreamReader As New System.IO.StreamReader(ofdCollision.FileName)
+                            objStreamReader.Close()
+                            objStreamReader = Nothing
                     End Select
                 Catch ex As Exception
 
@@ -603,12 +603,12 @@ Public Class Main
                     rtbScript.LoadFile(ofdOpen.FileName, RichTextBoxStreamType.PlainText)
 
                 Case Else
-                    Dim objtwStreamReader As New System.IO.StreamReader(ofdOpen.FileName)
-                    rtbScript.Text = objtwStreamReader.ReadToEnd()
+                    Dim objStreamReader As New System.IO.StreamReader(ofdOpen.FileName)
+                    rtbScript.Text = objStreamReader.ReadToEnd()
 
                     'Clears the reader
-                    objtwStreamReader.Close()
-                    objtwStreamReader = Nothing
+                    objStreamReader.Close()
+                    objStreamReader = Nothing
 
                     rtbScript.SelectionStart = 0
                     rtbScript.SelectionLength = 0
@@ -624,7 +624,7 @@ Public Class Main
         ' Clearing Modified right after loading stops New from asking about unsaved changes that
         ' came only from the load.
         rtbScript.Modified = False
-        txtScript.Text = currentFile.ToString
+        txtScript.Text = currentFile
 
     End Sub
 
@@ -722,9 +722,9 @@ Public Class Main
                     Select Case strFileExtension
                         Case ".jma|.jmm|.jmt|.jmr|.jmo"
                         Case Else
-                            Dim objtwStreamReader As New System.IO.StreamReader(ofdAnimations.FileName)
-                            objtwStreamReader.Close()
-                            objtwStreamReader = Nothing
+                            Dim objStreamReader As New System.IO.StreamReader(ofdAnimations.FileName)
+                            objStreamReader.Close()
+                            objStreamReader = Nothing
                     End Select
                 Catch ex As Exception
 
@@ -799,9 +799,9 @@ Public Class Main
                     Select Case strFileExtension
                         Case ".jms"
                         Case Else
-                            Dim objtwStreamReader As New System.IO.StreamReader(ofdPhysics.FileName)
-                            objtwStreamReader.Close()
-                            objtwStreamReader = Nothing
+                            Dim objStreamReader As New System.IO.StreamReader(ofdPhysics.FileName)
+                            objStreamReader.Close()
+                            objStreamReader = Nothing
                     End Select
                 Catch ex As Exception
 

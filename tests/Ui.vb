@@ -45,8 +45,8 @@ Friend Class DialogCloser
         For Each dialog As Form In Application.OpenForms
             If dialog.Modal Then
                 ' Mono's message box draws its text itself and keeps it in this field.
-                Dim text = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                Message = If(text Is Nothing, dialog.Text, CStr(text.GetValue(dialog)))
+                Dim textField = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Message = If(textField Is Nothing, dialog.Text, CStr(textField.GetValue(dialog)))
                 ' A file dialog takes OK only from its own button, which also reads the chosen name.
                 If answer = DialogResult.OK AndAlso dialog.AcceptButton IsNot Nothing Then
                     dialog.AcceptButton.PerformClick()
